@@ -274,7 +274,7 @@ Partial Class Form1
         'BtnDO
         '
         Me.BtnDO.Location = New System.Drawing.Point(216, 256)
-        Me.BtnDO.Size = New System.Drawing.Size(152, 20)
+        Me.BtnDO.Size = New System.Drawing.Size(152, 23)
         Me.BtnDO.Text = "Digtal Output"
         '
         'Panel3
@@ -567,7 +567,7 @@ Partial Class Form1
         'BtnAutoDI
         '
         Me.BtnAutoDI.Location = New System.Drawing.Point(120, 264)
-        Me.BtnAutoDI.Size = New System.Drawing.Size(152, 20)
+        Me.BtnAutoDI.Size = New System.Drawing.Size(152, 23)
         Me.BtnAutoDI.Text = "Auto Scan DI Enable"
         '
         'Panel4
@@ -1069,11 +1069,12 @@ Partial Class Form1
         'BtnManualDI
         '
         Me.BtnManualDI.Location = New System.Drawing.Point(320, 264)
-        Me.BtnManualDI.Size = New System.Drawing.Size(152, 20)
+        Me.BtnManualDI.Size = New System.Drawing.Size(152, 23)
         Me.BtnManualDI.Text = "Manual Scan DI"
         '
         'Form1
         '
+        Me.ClientSize = New System.Drawing.Size(632, 416)
         Me.Controls.Add(Me.TabControl1)
         Me.Controls.Add(Me.BtnExit)
         Me.Text = "Demo DI & DO for Wincon8000"

@@ -272,9 +272,7 @@ Public Class Form1
             End If
             If DO_number = 8 Then Wincon.Wcon.i8064.DO_8(slotDO, Convert.ToByte(OutTemp))
         End If
-        ' This block also runs for an 8-channel card, after that card's write. Bits 8 to 15 of
-        ' OutTemp then follow the hidden checkboxes and stay there for later clicks.
-        If DO_number > 7 Then
+        If DO_number > 15 Then
             If (CheckBoxDO8.Checked) Then
                 OutTemp = OutTemp Or &H100&
             Else
