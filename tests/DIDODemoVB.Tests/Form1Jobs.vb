@@ -1,5 +1,3 @@
-Imports System.Drawing
-
 ''' <summary>One test per job of the window, each through Form1 as the program joins it.</summary>
 Public Class Form1Jobs
     Inherits FormTest

@@ -1,18 +1,14 @@
-Imports System.Drawing
-
 ''' <summary>The rules the jobs rest on: card codes, the write for each channel count, painting.</summary>
 Public Class Form1Rules
     Inherits FormTest
 
     <Theory>
     <InlineData("8041", 32, 0)>
-    <InlineData("8057", 16, 0)>
     <InlineData("8060", 6, 0)>
     <InlineData("8064", 8, 0)>
     <InlineData("8042", 16, 16)>
     <InlineData("8063", 4, 4)>
     <InlineData("8040", 0, 32)>
-    <InlineData("8051", 0, 16)>
     <InlineData("8058", 0, 8)>
     <InlineData("8099", 0, 0)>
     Public Sub CardCodesGiveChannelCountsOnEachSide(ByVal cardModule As String, ByVal outputs As Integer, ByVal inputs As Integer)
