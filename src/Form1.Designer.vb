@@ -302,7 +302,7 @@ Partial Class Form1
         'CheckBoxDO23
         '
         Me.CheckBoxDO23.Location = New System.Drawing.Point(512, 8)
-        Me.CheckBoxDO23.Size = New System.Drawing.Size(56, 20)
+        Me.CheckBoxDO23.Size = New System.Drawing.Size(64, 20)
         Me.CheckBoxDO23.Text = "DO 23"
         '
         'CheckBoxDO22
@@ -374,7 +374,7 @@ Partial Class Form1
         'CheckBoxDO31
         '
         Me.CheckBoxDO31.Location = New System.Drawing.Point(512, 56)
-        Me.CheckBoxDO31.Size = New System.Drawing.Size(56, 20)
+        Me.CheckBoxDO31.Size = New System.Drawing.Size(64, 20)
         Me.CheckBoxDO31.Text = "DO 31"
         '
         'CheckBoxDO27
@@ -546,7 +546,7 @@ Partial Class Form1
         'CheckBoxDO15
         '
         Me.CheckBoxDO15.Location = New System.Drawing.Point(512, 8)
-        Me.CheckBoxDO15.Size = New System.Drawing.Size(56, 20)
+        Me.CheckBoxDO15.Size = New System.Drawing.Size(64, 20)
         Me.CheckBoxDO15.Text = "DO 15"
         '
         'TabPageDI

@@ -44,6 +44,7 @@ Public Class Form1
         temp = Wincon.Wcon.System.GetNameOfModule(slot, tmp)
         If DoChk Then
             slotDO = slot
+            OutTemp = 0
             TextBoxDO.Text = "I-" & tmp
             BtnDO.Enabled = True
             ' A code absent from this list counts as no output card. The count then drops to 0,
@@ -240,9 +241,8 @@ Public Class Form1
             Else
                 OutTemp = OutTemp And Not &H8&
             End If
-            ' Every 8-bit write passes OutTemp through Convert.ToByte, which throws
-            ' OverflowException if any bit above bit 7 is set. So these writes depend on bits 8
-            ' and up being clear.
+            ' OutTemp starts at 0 for each output slot, so it holds only this card's bits and
+            ' fits Convert.ToByte.
             If DO_number = 4 Then Wincon.Wcon.i8063.DIO_DO_8(slotDO, Convert.ToByte(OutTemp))
         End If
         If DO_number > 5 Then

@@ -33,11 +33,12 @@ Public Class Form1Rules
     Public Sub EightChannelWritesLeaveTheHiddenBoxesOut()
         Start("1 8057", "2 8064")
         Tick(8)
+        form.BtnDO.PerformClick()
         form.ComboBoxDOSlot.SelectedIndex = 1
         Tick(0)
         form.BtnDO.PerformClick()
         form.BtnDO.PerformClick()
-        Assert.Equal({"slot 2 DO 0x1", "slot 2 DO 0x1"}, Written)
+        Assert.Equal({"slot 1 DO 0x100", "slot 2 DO 0x1", "slot 2 DO 0x1"}, Written)
     End Sub
 
     <Fact>
