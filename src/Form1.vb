@@ -10,7 +10,7 @@ Public Class Form1
     ''' card's count.
     ''' </summary>
     Public InData, OutTemp As Long
-    Public temp As Integer
+    Public moduleCode As Integer
 
     Public Sub New()
         MyBase.New()
@@ -40,16 +40,16 @@ Public Class Form1
     ''' fields and controls change.
     ''' </summary>
     Private Sub foundModuleDIO(ByVal slot As Integer, ByVal DoChk As Boolean)
-        Dim tmp As String = ""
-        temp = Wincon.Wcon.System.GetNameOfModule(slot, tmp)
+        Dim moduleName As String = ""
+        moduleCode = Wincon.Wcon.System.GetNameOfModule(slot, moduleName)
         If DoChk Then
             slotDO = slot
             OutTemp = 0
-            TextBoxDO.Text = "I-" & tmp
+            TextBoxDO.Text = "I-" & moduleName
             BtnDO.Enabled = True
             ' A code absent from this list counts as no output card. The count then drops to 0,
             ' which makes BtnDO_Click do nothing.
-            Select Case temp
+            Select Case moduleCode
                 Case 41
                     DO_number = 32
                     Panel1.Visible = True
@@ -130,7 +130,7 @@ Public Class Form1
             End Select
         Else
             slotDI = slot
-            TextBoxDI.Text = "I-" & tmp
+            TextBoxDI.Text = "I-" & moduleName
             BtnAutoDI.Enabled = True
             ' Manual scan stays disabled while the timer polls, so both modes follow the Auto
             ' button's state.
@@ -140,7 +140,7 @@ Public Class Form1
                 BtnManualDI.Enabled = True
             End If
             ' Some codes appear in both lists, so the same card can be picked on either tab.
-            Select Case temp
+            Select Case moduleCode
                 Case 40
                     DI_number = 32
                     Panel4.Visible = True
