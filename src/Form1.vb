@@ -501,11 +501,11 @@ Public Class Form1
     Private Sub scanDI()
         Select Case DI_number
             Case 4, 8
-                InData = Convert.ToInt64(Wincon.Wcon.i8058.DI_8(slotDI))
+                InData = Wincon.Wcon.i8058.DI_8(slotDI)
             Case 16
-                InData = Convert.ToInt64(Wincon.Wcon.i8051.DI_16(slotDI))
+                InData = Wincon.Wcon.i8051.DI_16(slotDI)
             Case 32
-                InData = Convert.ToInt64(Wincon.Wcon.i8040.DI_32(slotDI))
+                InData = Wincon.Wcon.i8040.DI_32(slotDI)
         End Select
         Call showDI(InData)
     End Sub
@@ -551,7 +551,7 @@ Public Class Form1
         Else
             ' No card was found, so the text box still shows the "Not Found" result from the last
             ' probe.
-            ComboBoxDOSlot.Text = CStr(1)
+            ComboBoxDOSlot.Text = "1"
         End If
 
         i = 1
@@ -562,7 +562,7 @@ Public Class Form1
         If DI_number <> 0 Then
             ComboBoxDISlot.Text = CStr(slotDI)
         Else
-            ComboBoxDISlot.Text = CStr(1)
+            ComboBoxDISlot.Text = "1"
         End If
     End Sub
 
